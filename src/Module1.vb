@@ -97,8 +97,8 @@ Module Module1
     Public Function pickUP_filename(ByVal pass As String) As String
         Dim i As Integer
         For i = 0 To Len(pass)
-            If Mid(pass, Len(pass) - i, 1) = "\" Then
-                Return Mid(pass, Len(pass) - i, i)
+            If Mid(pass, Len(pass) - i, 1) = "\" Or Mid(pass, Len(pass) - i, 1) = System.IO.Path.DirectorySeparatorChar Then
+                Return Mid(pass, Len(pass) - i + 1, i)
             End If
         Next i
         Return ""
