@@ -57,6 +57,10 @@ Public Class Form1
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ProgressBar1.Visible = False
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message)
+            Exit Sub
+        End If
         MessageBox.Show(num_copied_file & "個のファイルをコピーしました")
         Form3.DataGridView1.Rows.Clear()
         For Each row As String() In e.Result

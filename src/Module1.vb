@@ -21,10 +21,10 @@ Module Module1
         load_folder = Form1.TextBox1.Text
         save_folder = Form1.TextBox2.Text
         'ここにInput機能として、ユーザー入力が無いor正しいフォルダの指定が無い時、メインソースを実行できないようにする
-        If Dir(load_folder, FileAttribute.Directory) = "" Then
+        If Not System.IO.Directory.Exists(load_folder) Then
             MessageBox.Show("対象フォルダが指定されていないか、パスが正しくありません")
             Exit Sub
-        ElseIf Dir(save_folder, FileAttribute.Directory) = "" Then
+        ElseIf Not System.IO.Directory.Exists(save_folder) Then
             MessageBox.Show("保存先フォルダが指定されていないか、パスが正しくありません")
             Exit Sub
         Else
@@ -76,9 +76,12 @@ Module Module1
         'カレントフォルダ以下にある全フォルダを取得し、
         'それぞれに対してステップ３以降を実行する。
         For Each stFolder As String In System.IO.Directory.GetDirectories(stRootPath)
-            ' A folder that cannot be read throws from GetFiles or GetDirectories, and nothing
-            ' here catches it, so the whole walk ends.
-            Dim strsFilesTmp As String() = GetFilesMostDeep(stFolder, stPattern)
+            ' A subfolder that cannot be read is skipped, and the walk goes on with the rest.
+            Dim strsFilesTmp As String() = Nothing
+            Try
+                strsFilesTmp = GetFilesMostDeep(stFolder, stPattern)
+            Catch ex As UnauthorizedAccessException
+            End Try
             If strsFilesTmp Is Nothing = False Then
                 strsFiles.AddRange(strsFilesTmp)
             End If
@@ -96,7 +99,7 @@ Module Module1
 
     Public Function pickUP_filename(ByVal pass As String) As String
         Dim i As Integer
-        For i = 0 To Len(pass)
+        For i = 0 To Len(pass) - 1
             If Mid(pass, Len(pass) - i, 1) = "\" Or Mid(pass, Len(pass) - i, 1) = System.IO.Path.DirectorySeparatorChar Then
                 Return Mid(pass, Len(pass) - i + 1, i)
             End If

@@ -11,8 +11,8 @@ ByVal stPattern As String) As String()
 
         'カレントフォルダにあるファイルを増やす。
         For Each stFile As String In System.IO.Directory.GetFiles(stRootPath, stPattern)
-            ' Files of this folder come first, then each subfolder's, depth first. An unreadable
-            ' folder throws and ends the walk.
+            ' Files of this folder come first, then each subfolder's, depth first. A subfolder that
+            ' cannot be read is skipped.
             strsFiles.Add(stFile)
         Next stFile
 
@@ -21,7 +21,11 @@ ByVal stPattern As String) As String()
         For Each stFolder As String In System.IO.Directory.GetDirectories(stRootPath)
             ' Unlike Module1.GetFilesMostDeep, there is no end_state check, so this walk cannot be
             ' stopped midway.
-            Dim strsFilesTmp As String() = GetFilesMostDeep(stFolder, stPattern)
+            Dim strsFilesTmp As String() = Nothing
+            Try
+                strsFilesTmp = GetFilesMostDeep(stFolder, stPattern)
+            Catch ex As UnauthorizedAccessException
+            End Try
             If strsFilesTmp Is Nothing = False Then
                 strsFiles.AddRange(strsFilesTmp)
             End If

@@ -8,6 +8,7 @@ Public Class FormTests
     Private ReadOnly load As String = IO.Path.Combine(root, "load")
     Private ReadOnly save As String = IO.Path.Combine(root, "save")
     Private messages As Integer
+    Private lastMessage As String
 
     Public Sub New()
         IO.Directory.CreateDirectory(IO.Path.Combine(load, "sub"))
@@ -18,7 +19,14 @@ Public Class FormTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Chmod("-R u+rwx", root)
         IO.Directory.Delete(root, True)
+    End Sub
+
+    ' Folders the test makes unreadable; as root this holds only without the DAC override
+    ' capabilities, which .ci/run drops.
+    Private Shared Sub Chmod(ByVal mode As String, ByVal path As String)
+        Process.Start("chmod", mode & " " & path).WaitForExit()
     End Sub
 
     ' Clicks a shown button, closing and counting the message boxes that follow, and pumps
@@ -31,6 +39,7 @@ Public Class FormTests
                                     For Each f As Form In Application.OpenForms
                                         If f.GetType().Name = "MessageBoxForm" Then
                                             messages = messages + 1
+                                            lastMessage = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
                                             f.Close()
                                             Exit For
                                         End If
@@ -49,6 +58,9 @@ Public Class FormTests
     <Fact>
     Public Sub Collection_copies_the_chosen_type_renames_clashes_and_lists_each_file()
         add_extension_to_list(",jpg,")
+        Dim locked As String = IO.Path.Combine(load, "locked")
+        IO.Directory.CreateDirectory(locked)
+        Chmod("000", locked)
         With selnoza.My.MyProject.Forms
             .Form1.Show()
             .Form1.TextBox1.Text = load
@@ -75,7 +87,7 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub Start_with_a_missing_folder_shows_the_message_and_starts_nothing()
+    Public Sub Start_with_a_missing_or_unreadable_folder_shows_a_message_and_copies_nothing()
         add_extension_to_list(",jpg,")
         With selnoza.My.MyProject.Forms
             .Form1.Show()
@@ -84,6 +96,11 @@ Public Class FormTests
             ClickAndWait(.Form1.Button4)
             Assert.Equal(1, messages)
             Assert.False(.Form1.ProgressBar1.Visible)
+            .Form1.TextBox1.Text = load
+            Chmod("000", load)
+            ClickAndWait(.Form1.Button4)
+            Assert.Equal(2, messages)
+            Assert.DoesNotContain("コピーしました", lastMessage)
             Assert.Empty(IO.Directory.GetFiles(save))
             .Form1.Close()
         End With

@@ -4,6 +4,7 @@ Public Class RuleTests
     Public Sub File_name_is_what_follows_the_last_separator()
         Assert.Equal("photo.jpg", pickUP_filename("C:\a\photo.jpg"))
         Assert.Equal("photo.jpg", pickUP_filename("/tmp/a/photo.jpg"))
+        Assert.Equal("", pickUP_filename("photo.jpg"))
     End Sub
 
     <Fact>
