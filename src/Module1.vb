@@ -97,11 +97,11 @@ Module Module1
 
     'パスからファイル名を切り出す関数
 
-    Public Function pickUP_filename(ByVal pass As String) As String
+    Public Function pickUP_filename(ByVal path As String) As String
         Dim i As Integer
-        For i = 0 To Len(pass) - 1
-            If Mid(pass, Len(pass) - i, 1) = "\" Or Mid(pass, Len(pass) - i, 1) = System.IO.Path.DirectorySeparatorChar Then
-                Return Mid(pass, Len(pass) - i + 1, i)
+        For i = 0 To Len(path) - 1
+            If Mid(path, Len(path) - i, 1) = "\" Or Mid(path, Len(path) - i, 1) = System.IO.Path.DirectorySeparatorChar Then
+                Return Mid(path, Len(path) - i + 1, i)
             End If
         Next i
         Return ""
