@@ -240,10 +240,9 @@ Module Module1
     Public Sub add_extension_to_list(ByVal extension_list As String)
 
         ' The first comma only marks a start, so any text before it is dropped.
-        Dim hitomozischeck As Boolean = True
+        Dim first_comma As Boolean = True
         Dim i As Integer = 1
         Dim keep As Integer = 1
-        Dim j As Integer = 1
         Dim number As Integer = 0
 
         ' Cuts the array back to one slot, discarding the previous list.
@@ -251,21 +250,19 @@ Module Module1
         Do Until i = Len(extension_list) + 1
             '指定した文字に出会うまで増分してゆく
             If Mid(extension_list, i, 1) = "," Then
-                If hitomozischeck = False Then
+                If first_comma = False Then
                     number = number + 1
                     ReDim Preserve extension_arrey(number)
-                    ' The item runs from keep up to this comma, since j equals i here. With
-                    ' ",jpg,png,", the commas at 5 and 9 store "jpg" and "png", and entry becomes
-                    ' 2. Doubled commas store "".
-                    extension_arrey(number) = Trim(Mid(extension_list, keep, j - keep))
+                    ' The item runs from keep up to this comma. With ",jpg,png,", the commas at 5
+                    ' and 9 store "jpg" and "png", and entry becomes 2. Doubled commas store "".
+                    extension_arrey(number) = Trim(Mid(extension_list, keep, i - keep))
 
                 Else
-                    hitomozischeck = False
+                    first_comma = False
                 End If
                 keep = i + 1
             End If
             i = i + 1
-            j = i
         Loop
         entry = number
     End Sub
