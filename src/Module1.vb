@@ -302,14 +302,12 @@ Module Module1
     ''' </summary>
     Public Function rename_file(ByVal str As String, ByVal tail As Integer, ByVal addtional_num As Integer) As String
         Dim i As Integer
-        Dim l As String
         If addtional_num = 1 Then
             rename_file = Left(str, Len(str) - tail) & "(" & addtional_num & ")" & Right(str, tail)
         Else
             i = count_letters_until_cal_appear(str, "(", 1)
 
-            l = Left(str, Len(str) - i)
-            rename_file = l & "(" & addtional_num & ")" & Right(str, tail)
+            rename_file = Left(str, Len(str) - i) & "(" & addtional_num & ")" & Right(str, tail)
         End If
 
     End Function
