@@ -10,7 +10,7 @@ Module Module1
     ''' Number of parsed extensions; extension_arrey holds them at indexes 1 through entry, and
     ''' index 0 stays empty.
     ''' </summary>
-    Public entry As Integer '追加機能備忘録コード整理
+    Public entry As Integer
     Public extension_arrey() As String
     Public num_copied_file As Integer
 
@@ -74,7 +74,7 @@ Module Module1
         Next stFile
 
         'カレントフォルダ以下にある全フォルダを取得し、
-        'それぞれに対してステップ３以降を実行する。
+        'それぞれに対してこの関数を再帰的に呼び出す。
         For Each stFolder As String In System.IO.Directory.GetDirectories(stRootPath)
             ' A subfolder that cannot be read is skipped, and the walk goes on with the rest.
             Dim strsFilesTmp As String() = Nothing

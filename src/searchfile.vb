@@ -17,7 +17,7 @@ ByVal stPattern As String) As String()
         Next stFile
 
         'カレントフォルダ以下にある全フォルダを取得し、
-        'それぞれに対してStepP(2)以降を実行する。
+        'それぞれに対してこの関数を再帰的に呼び出す。
         For Each stFolder As String In System.IO.Directory.GetDirectories(stRootPath)
             ' Unlike Module1.GetFilesMostDeep, there is no end_state check, so this walk cannot be
             ' stopped midway.
